@@ -137,6 +137,12 @@ Public Class Attr
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        ' The sizes are checked before anything is saved: one that is not a number keeps the dialog
+        ' open and leaves every setting as it was.
+        If Not (IsNumeric(txtTextHeight.Text) And IsNumeric(txtTextWidth.Text) And IsNumeric(txtTextSpacing.Text) And IsNumeric(txtLineSpace.Text)) Then
+            MessageBox.Show("高さ、幅、文字間隔、行間には数値を入力してください。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
         My.Settings.LineActive = chkLineActive.Checked
         My.Settings.TextActive = chkTextActive.Checked
         My.Settings.TextTextActive = chkTextTextActive.Checked
@@ -177,8 +183,7 @@ Public Class Attr
         End If
         My.Settings.TextTextStyle = cboTextTextStyle.Text
         My.Settings.TextFont = cboTextFont.Text
-        ' CDbl uses the current culture and raises an exception on empty or non-numeric text.
-        ' Settings assigned above keep their new values when that happens.
+        ' CDbl uses the current culture, as IsNumeric above does.
         My.Settings.TextHeight = CDbl(txtTextHeight.Text)
         My.Settings.TextWidth = CDbl(txtTextWidth.Text)
         My.Settings.TextSpacing = CDbl(txtTextSpacing.Text)

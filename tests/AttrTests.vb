@@ -94,12 +94,22 @@ Public Class AttrTests
     End Sub
 
     <Fact>
-    Public Sub OK_WithANonNumericHeight_Raises_AndKeepsWhatWasSavedBeforeIt()
+    Public Sub OK_WithANonNumericHeight_SaysSo_AndKeepsTheDialogOpenWithNothingSaved()
         Using dialog = Open(NewApp())
             dialog.cboLineLevel.Text = "Leader"
             dialog.txtTextHeight.Text = "high"
-            Assert.Throws(Of InvalidCastException)(Sub() dialog.btnOK.PerformClick())
-            Assert.Equal("Leader", PD_Hikidashi.My.Settings.LineLevel)
+            ' Closes the message box that OK opens.
+            Dim shown As String = Nothing
+            Dim closer As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        Dim box = System.Windows.Forms.Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot dialog)
+                                        If box IsNot Nothing Then shown = box.Text : box.Close()
+                                    End Sub
+            dialog.btnOK.PerformClick()
+            closer.Dispose()
+            Assert.Equal(dialog.Text, shown)
+            Assert.True(dialog.Visible)
+            Assert.Equal("", PD_Hikidashi.My.Settings.LineLevel)
             Assert.Equal(1.0, PD_Hikidashi.My.Settings.TextHeight)
         End Using
     End Sub
