@@ -9,10 +9,10 @@ Public Class Attr
 
     Private MSApp As MicroStationDGN.Application
 
-    Public Sub New(ByVal obj1 As MicroStationDGN.Application)
+    Public Sub New(ByVal app As MicroStationDGN.Application)
         InitializeComponent()
 
-        MSApp = obj1
+        MSApp = app
     End Sub
 
     ''' <summary>
