@@ -1,5 +1,3 @@
-Imports MicroStationDGN.Application
-
 Public Class Attr
     ''' <summary>
     ''' Shown in the colour, line style and weight lists for ByLevel. It is saved as -1 for colour
