@@ -105,7 +105,7 @@ Public Class Attr
             cboTextColor.Text = BYLEVEL_KEY
         End If
         If My.Settings.TextStyle <> "-1" Then
-            cboTextLineStyle.Text = My.Settings.TextStyle.ToString
+            cboTextLineStyle.Text = My.Settings.TextStyle
         Else
             cboTextLineStyle.Text = BYLEVEL_KEY
         End If
