@@ -4,7 +4,7 @@ Public Class FuncPD
     Public Function AddTextElement([MSApp] As MicroStationDGN.Application, [placeText] As String, [X] As Double, [Y] As Double, [justification] As MicroStationDGN.MsdTextJustification) As MicroStationDGN.TextElement
 
         'インスタンス生成
-        Dim MyTextElement As MicroStationDGN.TextElement : MyTextElement = Nothing
+        Dim MyTextElement As MicroStationDGN.TextElement
 
         '座標設定
         Dim placePoint As New MicroStationDGN.Point3d
@@ -30,7 +30,6 @@ Public Class FuncPD
     Public Sub ViewRedraw([MSApp] As MicroStationDGN.Application)
 
         Dim i As Integer
-        i = 0
 
         ' Views are indexed from 1, so the loop runs from 1 to Count inclusive.
         For i = 1 To MSApp.ActiveDesignFile.Views.Count
